@@ -1,0 +1,52 @@
+Partial Class Form_Adv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Group_Adv As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_Adv_FWHMSetBase As CustomControlsLib.MyButton
+    Friend WithEvents btn_Adv_Debug As CustomControlsLib.MyButton
+    Friend WithEvents btn_Adv_UsemSpectrum As CustomControlsLib.MyButton
+    Friend WithEvents btn_Adv_Raw_Import As CustomControlsLib.MyButton
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents txt_Adv_FineDivision As CustomControlsLib.MyTextBox
+    Friend WithEvents lbl_Adv_FineDivision As System.Windows.Forms.Label
+    Friend WithEvents lbl_Adv_BGWidth As System.Windows.Forms.Label
+    Friend WithEvents txt_Adv_BGWidth As CustomControlsLib.MyTextBox
+    Friend WithEvents lbl__Adv_BGColor As System.Windows.Forms.Label
+    Friend WithEvents txt_Adv_BG_Color As CustomControlsLib.MyTextBox
+    Friend WithEvents txt_Adv_INI As CustomControlsLib.MyTextBox
+    Friend WithEvents btn_Adv_DocsFolder As System.Windows.Forms.Button
+    Friend WithEvents btn_Adv_ExtraFolder As System.Windows.Forms.Button
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents btn_Adv_DataFolder As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents MyTextBox5 As CustomControlsLib.MyTextBox
+    Friend WithEvents MyTextBox6 As CustomControlsLib.MyTextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents MyTextBox7 As CustomControlsLib.MyTextBox
+    Friend WithEvents MyTextBox8 As CustomControlsLib.MyTextBox
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents btn_MarkIsotopeEne As CustomControlsLib.MyButton
+    Friend WithEvents btn_TEST As System.Windows.Forms.Button
+    Friend WithEvents btn_Transparent As CustomControlsLib.MyButton
+    Friend WithEvents btn_Backup As CustomControlsLib.MyButton
+    Friend WithEvents btn_Browsemode As CustomControlsLib.MyButton
+    Friend WithEvents GB_BS_X As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_CalibOntop As CustomControlsLib.MyButton
+    Friend WithEvents btn_CalibOverride As CustomControlsLib.MyButton
+    Friend WithEvents tk_C As System.Windows.Forms.TrackBar
+    Friend WithEvents tk_A As System.Windows.Forms.TrackBar
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txt_A As CustomControlsLib.MyTextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents lbl_BS_Offset As System.Windows.Forms.Label
+    Friend WithEvents txt_C As CustomControlsLib.MyTextBox
+    Friend WithEvents tk_B As System.Windows.Forms.TrackBar
+    Friend WithEvents lbl_BS_X_Multiply As System.Windows.Forms.Label
+    Friend WithEvents txt_B As CustomControlsLib.MyTextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txt_Energy As CustomControlsLib.MyTextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txt_FWHM_keV As CustomControlsLib.MyTextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+End Class
