@@ -39,4 +39,55 @@ Partial Class Form_Sim
     Friend WithEvents txt_S7 As CustomControlsLib.MyTextBox
     Friend WithEvents tk_S7 As System.Windows.Forms.TrackBar
     Friend WithEvents Label3 As System.Windows.Forms.Label
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents Group_Sim As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_Sim_Value As CustomControlsLib.MyButton
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txt_Weight As CustomControlsLib.MyTextBox
+    Friend WithEvents txt_CsRatio As CustomControlsLib.MyTextBox
+    Friend WithEvents btn_LockCs As CustomControlsLib.MyButton
+    Friend WithEvents btn_SaveLib As CustomControlsLib.MyButton
+    Friend WithEvents btn_LoadLib As CustomControlsLib.MyButton
+    Friend WithEvents txt_Sim_Width As CustomControlsLib.MyTextBox
+    Friend WithEvents GB_BS_X As System.Windows.Forms.GroupBox
+    Friend WithEvents txt_A As CustomControlsLib.MyTextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents lbl_BS_Offset As System.Windows.Forms.Label
+    Friend WithEvents txt_C As CustomControlsLib.MyTextBox
+    Friend WithEvents tk_B As System.Windows.Forms.TrackBar
+    Friend WithEvents lbl_BS_X_Multiply As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txt_Other As CustomControlsLib.MyTextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txt_GeoF As CustomControlsLib.MyTextBox
+    Friend WithEvents btn_S6 As CustomControlsLib.MyButton
+    Friend WithEvents btn_S5 As CustomControlsLib.MyButton
+    Friend WithEvents btn_S4 As CustomControlsLib.MyButton
+    Friend WithEvents btn_S3 As CustomControlsLib.MyButton
+    Friend WithEvents btn_S2 As CustomControlsLib.MyButton
+    Friend WithEvents txt_F6 As CustomControlsLib.MyTextBox
+    Friend WithEvents lbl_S6 As System.Windows.Forms.Label
+    Friend WithEvents txt_S6 As CustomControlsLib.MyTextBox
+    Friend WithEvents tk_S6 As System.Windows.Forms.TrackBar
+    Friend WithEvents txt_F5 As CustomControlsLib.MyTextBox
+    Friend WithEvents lbl_S5 As System.Windows.Forms.Label
+    Friend WithEvents txt_S5 As CustomControlsLib.MyTextBox
+    Friend WithEvents tk_S5 As System.Windows.Forms.TrackBar
+    Friend WithEvents txt_F4 As CustomControlsLib.MyTextBox
+    Friend WithEvents lbl_S4 As System.Windows.Forms.Label
+    Friend WithEvents txt_S4 As CustomControlsLib.MyTextBox
+    Friend WithEvents tk_S4 As System.Windows.Forms.TrackBar
+    Friend WithEvents txt_F3 As CustomControlsLib.MyTextBox
+    Friend WithEvents lbl_S3 As System.Windows.Forms.Label
+    Friend WithEvents txt_S3 As CustomControlsLib.MyTextBox
+    Friend WithEvents tk_S3 As System.Windows.Forms.TrackBar
+    Friend WithEvents lbl_f0 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txt_F2 As CustomControlsLib.MyTextBox
+    Friend WithEvents lbl_S2 As System.Windows.Forms.Label
+    Friend WithEvents txt_S2 As CustomControlsLib.MyTextBox
+    Friend WithEvents tk_S2 As System.Windows.Forms.TrackBar
 End Class

@@ -2788,4 +2788,265 @@ Partial Public Class Form_Sim
 
 #End Region
 
+    ' The rows by spectrum: 1 BG, 2..7 the parts, 8..10 Ref1..Ref3.
+    Private ShowBtn(10) As CustomControlsLib.MyButton
+    Private CoefTxt(10) As CustomControlsLib.MyTextBox
+    Private FacTxt(10) As CustomControlsLib.MyTextBox
+    Private CoefTk(10) As TrackBar
+    Private ValueLbl(10) As Label
+    Private Busy As Boolean = False
+
+    Public Sub New()
+        InitializeComponent()
+        For n = 1 To 10
+            Dim sfx = If(n = 1, "BG", If(n <= 7, "S" & n, "Refx" & (n - 7)))
+            ShowBtn(n) = Controls.Find("btn_" & sfx, True)(0)
+            CoefTxt(n) = Controls.Find("txt_" & sfx, True)(0)
+            CoefTk(n) = Controls.Find("tk_" & sfx, True)(0)
+            If n > 1 Then
+                FacTxt(n) = Controls.Find(If(n <= 7, "txt_F" & n, "txt_F_Refx" & (n - 7)), True)(0)
+                ValueLbl(n) = Controls.Find("lbl_" & sfx, True)(0)
+            End If
+        Next
+    End Sub
+
+    Private Sub Form_Sim_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Me.Hide()
+        e.Cancel = True
+    End Sub
+
+#Region "Simulated spectrum"
+
+    ''' <summary>A part's weight in the simulated spectrum: its coefficient times its factor.</summary>
+    Friend Function PartWeight(ByVal n As Integer) As Double
+        Return CoefTxt(n).NumericValue * If(FacTxt(n) Is Nothing, 1.0R, FacTxt(n).NumericValue)
+    End Function
+
+    ''' <summary>Whether part n is in the simulated spectrum: its button for 2..7, UseReference for BG and Ref1..3.</summary>
+    Friend Function PartUsed(ByVal n As Integer) As Boolean
+        If 2 <= n And n <= 7 Then Return ShowBtn(n).Checked
+        Return Spectrometer.UseReference(If(n = 1, 0, n - 7))
+    End Function
+
+    ''' <summary>
+    ''' The simulated spectrum: the sum of each used part's interpolated spectrum (SpeS, per
+    ''' second) times its weight, over the current spectrum's live time, on the fixed grid.
+    ''' </summary>
+    Friend Sub CalcSpecSim()
+        Dim res = Spectrum(SpecSimResult)
+        Dim len = 0
+        For n = 1 To 10
+            If PartUsed(n) Then len = Math.Max(len, Spectrum(n).SpeS.Length)
+        Next
+        res.Valid = len > 0
+        SpecSimCalc = False
+        If len = 0 Then Return
+        Dim y(len - 1) As Single
+        For n = 1 To 10
+            If Not PartUsed(n) Then Continue For
+            Dim s = Spectrum(n).SpeS, w = PartWeight(n)
+            For k = 0 To s.Length - 1
+                y(k) += CSng(w * s(k))
+            Next
+        Next
+        Dim lt = If(SpeCur.Valid, SpeCur.LT, 1)
+        For k = 0 To len - 1
+            y(k) *= CSng(lt)
+        Next
+        res.Spe = y
+        res.LT = lt
+        res.Count = y.Sum(Function(c) CDbl(c))
+        res.Recalc = True
+        Sim_Values()
+    End Sub
+
+    ''' <summary>Each part's value in its label: weight times the factors, per kg with Value/kg.</summary>
+    Friend Sub Sim_Values()
+        For n = 2 To 10
+            Dim v = PartWeight(n) * txt_GeoF.NumericValue * txt_Other.NumericValue * Form_Main.IsoFactor(n - 2)
+            If btn_Sim_Value.Checked Then v /= txt_Weight.NumericValue / 1000.0R
+            ValueLbl(n).Text = Sdigits(v, 3)
+        Next
+    End Sub
+
+    Private Sub SimRedraw()
+        Sim_Values()
+        SpecSimCalc = True
+        If btn_Active.Checked Then Redraw(False)
+    End Sub
+
+    Private Sub btn_Active_ClickButtonArea(Sender As Object, e As EventArgs) Handles btn_Active.ClickButtonArea
+        Spectrum(SpecSimResult).Show = btn_Active.Checked
+        SpecSimCalc = True
+        Redraw(False)
+    End Sub
+
+    Private Sub txt_Sim_Width_TextChanged(sender As Object, e As EventArgs) Handles txt_Sim_Width.TextChanged
+        If Not EventsAreEnabled Then Return
+        With Spectrum(SpecSimResult)
+            .GraphWidth = txt_Sim_Width.NumericValueInteger
+            .pen = New Pen(.GraphColor, .GraphWidth)
+        End With
+        Redraw(False)
+    End Sub
+
+#End Region
+
+#Region "Parts"
+
+    ''' <summary>Shows part n; for BG and Ref1..3 also makes the simulated spectrum use it.</summary>
+    Private Sub btn_Show_MouseClick(sender As Object, e As MouseEventArgs) Handles btn_S2.MouseClick, btn_S3.MouseClick,
+            btn_S4.MouseClick, btn_S5.MouseClick, btn_S6.MouseClick, btn_S7.MouseClick, btn_BG.MouseClick,
+            btn_Refx1.MouseClick, btn_Refx2.MouseClick, btn_Refx3.MouseClick
+        Dim b = CType(sender, CustomControlsLib.MyButton)
+        Dim n = CInt(b.AccessibleName)
+        Dim s = Spectrum(n)
+        If Not s.Valid AndAlso FileExists(IO.Path.Combine(DataDir, s.Name & ".tms")) Then s.Load(Nothing, True, True)
+        If Not s.Valid Then b.Checked = False
+        s.Show = b.Checked
+        If n = 1 Or n >= 8 Then
+            Spectrometer.UseReference(If(n = 1, 0, n - 7)) = b.Checked
+            Refs_btns(If(n = 1, 0, n - 7)).Checked = b.Checked
+        End If
+        If Form_buffer.Visible AndAlso Form_buffer.N = n Then Form_buffer.btn_Buf_Show.Checked = b.Checked
+        SpecSimCalc = True
+        Redraw(False)
+    End Sub
+
+    ''' <summary>The coefficient's slider: 10^(value/250), so ±1000 spans 1E-4..1E4.</summary>
+    Private Sub tk_Coef_Scroll(sender As Object, e As EventArgs) Handles tk_S2.Scroll, tk_S3.Scroll, tk_S4.Scroll, tk_S5.Scroll,
+            tk_S6.Scroll, tk_S7.Scroll, tk_BG.Scroll, tk_Refx1.Scroll, tk_Refx2.Scroll, tk_Refx3.Scroll
+        Dim t = CType(sender, TrackBar)
+        CoefTxt(CInt(t.AccessibleName)).NumericValue = Math.Round(10 ^ (t.Value / 250.0R), 3)
+    End Sub
+
+    Private Sub txt_Coef_TextChanged(sender As Object, e As EventArgs) Handles txt_S2.TextChanged, txt_S3.TextChanged,
+            txt_S4.TextChanged, txt_S5.TextChanged, txt_S6.TextChanged, txt_S7.TextChanged, txt_BG.TextChanged,
+            txt_Refx1.TextChanged, txt_Refx2.TextChanged, txt_Refx3.TextChanged
+        If Not EventsAreEnabled Then Return
+        Dim t = CType(sender, CustomControlsLib.MyTextBox)
+        Dim n = CInt(t.AccessibleName)
+        Dim v = t.NumericValue
+        Dim tk = CoefTk(n)
+        tk.Value = If(v <= 0, tk.Minimum, CInt(Math.Max(tk.Minimum, Math.Min(tk.Maximum, 250 * Math.Log10(v)))))
+        tk.BackColor = If(tk.Value = 0, SystemColors.Control, HighlightColor)
+        If n = 3 Then LockCs()
+        SimRedraw()
+    End Sub
+
+    Private Sub txt_F_TextChanged(sender As Object, e As EventArgs) Handles txt_F2.TextChanged, txt_F3.TextChanged, txt_F4.TextChanged,
+            txt_F5.TextChanged, txt_F6.TextChanged, txt_F7.TextChanged, txt_F_Refx1.TextChanged, txt_F_Refx2.TextChanged, txt_F_Refx3.TextChanged,
+            txt_Weight.TextChanged, txt_GeoF.TextChanged, txt_Other.TextChanged
+        If Not EventsAreEnabled Then Return
+        SimRedraw()
+    End Sub
+
+    Private Sub btn_C_MouseClick(sender As Object, e As MouseEventArgs) Handles btn_C1.MouseClick, btn_C2.MouseClick, btn_C3.MouseClick,
+            btn_C4.MouseClick, btn_C5.MouseClick, btn_C6.MouseClick, btn_C7.MouseClick, btn_C8.MouseClick, btn_C9.MouseClick, btn_C10.MouseClick
+        Dim n = CInt(CType(sender, Control).AccessibleName)
+        Form_color.Pick(If(n = 1, 11, If(n <= 7, 200 + n, 100 + n)))
+    End Sub
+
+    ''' <summary>A right click restores the factory value, kept in AccessibleDescription.</summary>
+    Private Sub txt_right_MouseDown(sender As Object, e As MouseEventArgs) Handles txt_S2.MouseDown, txt_S3.MouseDown, txt_S4.MouseDown,
+            txt_S5.MouseDown, txt_S6.MouseDown, txt_S7.MouseDown, txt_BG.MouseDown, txt_Refx1.MouseDown, txt_Refx2.MouseDown,
+            txt_Refx3.MouseDown, txt_F2.MouseDown, txt_F3.MouseDown, txt_F4.MouseDown, txt_F5.MouseDown, txt_F6.MouseDown,
+            txt_F7.MouseDown, txt_F_Refx1.MouseDown, txt_F_Refx2.MouseDown, txt_F_Refx3.MouseDown, txt_A.MouseDown, txt_B.MouseDown,
+            txt_C.MouseDown, txt_Weight.MouseDown, txt_GeoF.MouseDown, txt_Other.MouseDown, txt_CsRatio.MouseDown, txt_Sim_Width.MouseDown
+        If e.Button <> MouseButtons.Right Then Return
+        Dim Box = CType(sender, CustomControlsLib.MyTextBox)
+        Box.Text = Box.AccessibleDescription
+        Box.Focus()
+    End Sub
+
+    Private Sub txt_Enter(sender As Object, e As EventArgs) Handles txt_S2.Enter, txt_S3.Enter, txt_S4.Enter, txt_S5.Enter, txt_S6.Enter,
+            txt_S7.Enter, txt_BG.Enter, txt_Refx1.Enter, txt_Refx2.Enter, txt_Refx3.Enter, txt_F2.Enter, txt_F3.Enter, txt_F4.Enter,
+            txt_F5.Enter, txt_F6.Enter, txt_F7.Enter, txt_F_Refx1.Enter, txt_F_Refx2.Enter, txt_F_Refx3.Enter, txt_A.Enter, txt_B.Enter,
+            txt_C.Enter, txt_Weight.Enter, txt_GeoF.Enter, txt_Other.Enter, txt_CsRatio.Enter, txt_Sim_Width.Enter
+        txt_num_enter(sender)
+    End Sub
+
+    Private Sub txt_Leave(sender As Object, e As EventArgs) Handles txt_S2.Leave, txt_S3.Leave, txt_S4.Leave, txt_S5.Leave, txt_S6.Leave,
+            txt_S7.Leave, txt_BG.Leave, txt_Refx1.Leave, txt_Refx2.Leave, txt_Refx3.Leave, txt_F2.Leave, txt_F3.Leave, txt_F4.Leave,
+            txt_F5.Leave, txt_F6.Leave, txt_F7.Leave, txt_F_Refx1.Leave, txt_F_Refx2.Leave, txt_F_Refx3.Leave, txt_A.Leave, txt_B.Leave,
+            txt_C.Leave, txt_Weight.Leave, txt_GeoF.Leave, txt_Other.Leave, txt_CsRatio.Leave, txt_Sim_Width.Leave
+        txt_num_leave(sender)
+    End Sub
+
+#End Region
+
+#Region "Cs lock, value and library"
+
+    ''' <summary>While locked, Cs134's coefficient is Cs137's times the ratio.</summary>
+    Private Sub LockCs()
+        If btn_LockCs.Checked Then txt_S4.NumericValue = Math.Round(txt_S3.NumericValue * txt_CsRatio.NumericValue, 3)
+    End Sub
+
+    Private Sub btn_LockCs_ClickButtonArea(Sender As Object, e As EventArgs) Handles btn_LockCs.ClickButtonArea
+        LockCs()
+    End Sub
+
+    Private Sub txt_CsRatio_TextChanged(sender As Object, e As EventArgs) Handles txt_CsRatio.TextChanged
+        If Not EventsAreEnabled Then Return
+        LockCs()
+    End Sub
+
+    Private Sub btn_Sim_Value_ClickButtonArea(Sender As Object, e As EventArgs) Handles btn_Sim_Value.ClickButtonArea
+        btn_Sim_Value.Checked = Not btn_Sim_Value.Checked
+        Sim_Values()
+    End Sub
+
+    ''' <summary>The boxes whose values the library keeps.</summary>
+    Private Function LibBoxes() As IEnumerable(Of CustomControlsLib.MyTextBox)
+        Return CoefTxt.Skip(1).Concat(FacTxt.Skip(2)).Concat({txt_A, txt_B, txt_C, txt_Weight, txt_GeoF, txt_Other, txt_CsRatio, txt_Sim_Width})
+    End Function
+
+    Private Sub btn_SaveLib_ClickButtonArea(Sender As Object, e As EventArgs) Handles btn_SaveLib.ClickButtonArea
+        Dim lines = LibBoxes().Select(Function(t) t.Name & "=" & t.NumericValue.ToString(Globalization.CultureInfo.InvariantCulture)).ToList
+        lines.Add("btn_LockCs=" & btn_LockCs.Checked.ToString)
+        IO.File.WriteAllLines(IO.Path.Combine(DataDir, btn_SaveLib.AccessibleName), lines)
+    End Sub
+
+    Private Sub btn_LoadLib_ClickButtonArea(Sender As Object, e As EventArgs) Handles btn_LoadLib.ClickButtonArea
+        Dim lib_ = Read_INI(IO.Path.Combine(DataDir, btn_LoadLib.AccessibleName))
+        If lib_.Count = 0 Then MsgBox("No library " & btn_LoadLib.AccessibleName & " in " & DataDir) : Return
+        If lib_.ContainsKey("btn_LockCs") Then btn_LockCs.Checked = CBool(lib_("btn_LockCs"))
+        For Each t In LibBoxes()
+            If lib_.ContainsKey(t.Name) Then t.NumericValue = Double.Parse(lib_(t.Name), Globalization.CultureInfo.InvariantCulture)
+        Next
+    End Sub
+
+#End Region
+
+#Region "Calibration for SpecSim"
+
+    ''' <summary>E = C + B·Ef + A·1E-7·Ef², Ef the energy of the fixed grid, applied to the simulated spectrum.</summary>
+    Private Sub txt_Calib_TextChanged(sender As Object, e As EventArgs) Handles txt_A.TextChanged, txt_B.TextChanged, txt_C.TextChanged
+        If Not EventsAreEnabled OrElse Busy Then Return
+        Busy = True
+        Dim B = txt_B.NumericValue
+        B = If(B >= 1, Math.Sqrt((B - 1) / 49) * 1000, -Math.Sqrt((1 / B - 1) / 49) * 1000)
+        tk_B.Value = CInt(Math.Max(-1000, Math.Min(1000, B)))
+        tk_B.BackColor = If(tk_B.Value = 0, SystemColors.Control, HighlightColor)
+        Busy = False
+        With Spectrum(SpecSimResult)
+            .CalibC = CSng(txt_C.NumericValue)
+            .CalibB = CSng(txt_B.NumericValue * FixedEnergyStep)
+            .CalibA = CSng(txt_A.NumericValue / 10000000.0R * FixedEnergyStep * FixedEnergyStep)
+            .Recalc = True
+        End With
+        If btn_Active.Checked Then Redraw(False)
+    End Sub
+
+    Private Sub tk_B_Scroll(sender As Object, e As EventArgs) Handles tk_B.Scroll
+        If Busy Then Return
+        Busy = True
+        Dim X = (tk_B.Value / 1000.0R) ^ 2 * 49.0R
+        txt_B.NumericValue = Math.Round(If(tk_B.Value >= 0, 1 + X, 1 / (1 + X)), 3)
+        Busy = False
+        txt_Calib_TextChanged(txt_B, e)
+    End Sub
+
+#End Region
+
 End Class
