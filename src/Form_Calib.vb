@@ -111,6 +111,8 @@ Partial Public Class Form_Calib
         txt_C_Busy = True
         ' For example, slider position 37 gives an offset of 18.5.
         txt_C.NumericValue = tk_C.Value / 2.0
+        SpeCur.CalibC = CSng(txt_C.NumericValue)
+        Spectrometer.mCalibC = SpeCur.CalibC
 
         calib_redraw()
 
@@ -185,6 +187,8 @@ Partial Public Class Form_Calib
         End If
         ' Limits the number of maximum characters
         If txt_B.Text.Length > 5 Then txt_B.Text = txt_B.Text.Substring(0, 5)
+        SpeCur.CalibB = CSng(txt_B.NumericValue)
+        Spectrometer.mCalibB = SpeCur.CalibB
 
         ' Mark in red the track bars if values are changed from factory setup
         If tk_B.Value = 0 Then
@@ -237,6 +241,8 @@ Partial Public Class Form_Calib
         ' From track bar to text box, begin by updating the text box content (the text box event will fire again)
         txt_A_Busy = True
         txt_A.NumericValue = tk_A.Value
+        SpeCur.CalibA = CSng(txt_A.NumericValue) / 10000000.0F
+        Spectrometer.mCalibA = SpeCur.CalibA
 
         ' Mark in red the track bars if values are changed from factory setup
         If Math.Abs(tk_A.Value) <> 0 Then

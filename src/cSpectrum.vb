@@ -230,10 +230,7 @@ Friend Class cSpectrum
         Dim s = Spectrum(n)
         Dim f = If(PerSecond AndAlso s.LT > 0, 1 / s.LT, 1)
         For k = 0 To target.Length - 1
-            Dim x = s.EnergyToBinSpe(k * FixedEnergyStep)
-            ' Counts per bin become counts per grid point through the bins' width.
-            Dim w = Math.Abs(s.EnergyToBinSpe((k + 0.5) * FixedEnergyStep) - s.EnergyToBinSpe((k - 0.5) * FixedEnergyStep))
-            target(k) = CSng(Interp(source, x) * w * f)
+            target(k) = CSng(Interp(source, s.EnergyToBinSpe(k * FixedEnergyStep)) * f)
         Next
     End Sub
 
@@ -270,7 +267,7 @@ Friend Class cSpectrum
         Try
             Dim counts As New List(Of Single), energies As New List(Of Single), bga As New List(Of Single)
             Dim inBG = False
-            Dim lt As Double = 1, orig = ""
+            Dim fileLT As Double = 1, orig = ""
             For Each line In IO.File.ReadAllLines(path)
                 line = line.Trim
                 If line = "" Or line.StartsWith("#") Then Continue For
@@ -279,7 +276,7 @@ Friend Class cSpectrum
                 If eq > 0 Then
                     Dim v = line.Substring(eq + 1).Trim
                     Select Case line.Substring(0, eq).Trim
-                        Case "LT" : lt = Double.Parse(v, Inv)
+                        Case "LT" : fileLT = Double.Parse(v, Inv)
                         Case "Origine" : orig = v
                     End Select
                     Continue For
@@ -296,7 +293,7 @@ Friend Class cSpectrum
             Spe = counts.ToArray
             Ene = If(energies.Count = counts.Count, energies.ToArray, Nothing)
             SpeBGa = If(bga.Count > 0, bga.ToArray, Nothing)
-            LT = lt
+            LT = fileLT
             Origine = If(orig = "", IO.Path.GetFileName(path), orig)
             Count = Spe.Sum(Function(c) CDbl(c))
             File = path
