@@ -124,6 +124,9 @@ Public Module SolriVan_Program
         Main_Refbtns(1) = Form_Sim.btn_Refx1
         Main_Refbtns(2) = Form_Sim.btn_Refx2
         Main_Refbtns(3) = Form_Sim.btn_Refx3
+        For n = 0 To 17
+            Form_color.Apply(If(n = 0, 1, If(n = 1, 11, If(n <= 7, 200 + n, 100 + n))), Spectrum(n).GraphColor)
+        Next
 
         EventsAreEnabled = True
         ' The calibration window shows the current spectrum's calibration.

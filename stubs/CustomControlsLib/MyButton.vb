@@ -113,7 +113,7 @@ Namespace CustomControlsLib
             Dim blend = If(Checked, ColorFillBlendChecked, ColorFillBlend)
             Dim fill = If(Checked, FillTypeChecked, FillType)
             Dim brush As Brush
-            If fill = eFillType.LinearVertical AndAlso blend IsNot Nothing AndAlso blend.iColor IsNot Nothing AndAlso blend.iColor.Length > 1 Then
+            If fill = eFillType.LinearVertical AndAlso (Checked Or BackColor.A < 255) AndAlso blend IsNot Nothing AndAlso blend.iColor IsNot Nothing AndAlso blend.iColor.Length > 1 Then
                 Dim lb As New LinearGradientBrush(r, Color.White, Color.Black, LinearGradientMode.Vertical)
                 Dim cb As New ColorBlend(blend.iColor.Length)
                 cb.Colors = blend.iColor
@@ -121,7 +121,8 @@ Namespace CustomControlsLib
                 lb.InterpolationColors = cb
                 brush = lb
             Else
-                brush = New SolidBrush(If(Checked, ColorFillSolidChecked, ColorFillSolid))
+                ' A back colour that the program gives the button shows as its fill.
+                brush = New SolidBrush(If(Checked, ColorFillSolidChecked, If(BackColor.A = 255, BackColor, ColorFillSolid)))
             End If
             g.FillPath(brush, path)
             brush.Dispose()
@@ -129,7 +130,7 @@ Namespace CustomControlsLib
                 g.DrawPath(p, path)
             End Using
 
-            Dim fmt As TextFormatFlags = TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine
+            Dim fmt As TextFormatFlags = TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.NoPrefix
             Dim fore As Color = If(Not Enabled, SystemColors.GrayText, If(Checked, ForeColorChecked, ForeColor))
             TextRenderer.DrawText(g, Text, Font, r, fore, fmt)
         End Sub
