@@ -22,7 +22,9 @@ Partial Public Class Form_buffer
                 If SpeN.Valid = False Then SpeN.Load(System.IO.Path.Combine(DataDir, SpeN.Name & ".tms"), True, False)
                 If SpeN.Valid = False Then btn_Buf_Show.Checked = False
                 SpeN.Show = btn_Buf_Show.Checked
-                If (N <> 0) AndAlso (0 <= nref AndAlso nref <= 10) Then
+                If SpecSim Then
+                    Sim_btns(N).Checked = btn_Buf_Show.Checked
+                ElseIf (N <> 0) AndAlso (0 <= nref AndAlso nref <= 10) Then
                     Refs_btns(nref).Checked = btn_Buf_Show.Checked
                 End If
                 If Ref123 Then
