@@ -258,12 +258,12 @@ Friend Class cSpectrum
 #Region "Files"
 
     ''' <summary>
-    ''' Loads the counts from path (its own file, else DataDir\Name.tms, when empty), and its
+    ''' Loads the counts from path (DataDir\Name.tms when empty), and its
     ''' settings from the .tmi beside it when WithSettings. A missing or unreadable file is told
     ''' unless Quiet.
     ''' </summary>
     Friend Sub Load(ByVal path As String, ByVal WithSettings As Boolean, ByVal Quiet As Boolean)
-        If String.IsNullOrEmpty(path) Then path = If(FileExists(File), File, IO.Path.Combine(DataDir, Name & ".tms"))
+        If String.IsNullOrEmpty(path) Then path = IO.Path.Combine(DataDir, Name & ".tms")
         Try
             Dim counts As New List(Of Single), energies As New List(Of Single), bga As New List(Of Single)
             Dim inBG = False

@@ -64,7 +64,7 @@ Public Module Ui
         Raise(t, "OnScroll", EventArgs.Empty)
     End Sub
 
-    Private Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
+    Public Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
         c.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
