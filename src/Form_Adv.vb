@@ -108,12 +108,15 @@ Partial Public Class Form_Adv
                 .cbox.Items.Add(IO.Path.GetFileName(f))
             Next
             .OK = False
-            .ShowDialog()
+            .ShowDialog(Me)
+            ' Mono leaves this window disabled when the dialog only hides itself.
+            Enabled = False : Enabled = True
+            Dim chosen = Enumerable.Range(1, .cbox.Items.Count - 1).Where(Function(i) .cbox.GetItemChecked(i)).Select(Function(i) CStr(.cbox.Items(i))).ToList
             If Not .OK Then Return
             Dim dest = IO.Path.Combine(DataDir, "Backup_" & Now.ToString("yyyyMMdd_HHmmss"))
             IO.Directory.CreateDirectory(dest)
-            For i = 1 To .cbox.Items.Count - 1
-                If .cbox.GetItemChecked(i) Then IO.File.Copy(IO.Path.Combine(DataDir, .cbox.Items(i)), IO.Path.Combine(dest, .cbox.Items(i)), True)
+            For Each f In chosen
+                IO.File.Copy(IO.Path.Combine(DataDir, f), IO.Path.Combine(dest, f), True)
             Next
             Log("Backup", dest)
         End With
