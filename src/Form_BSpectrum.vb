@@ -29,6 +29,10 @@ Partial Public Class Form_BSpectrum
         Dim s = Spectrum(BS_Ref)
         s.Load(IO.Path.Combine(DataDir, CStr(lst_Files.SelectedItem)), True, False)
         If Not s.Valid Then Return
+        If BS_Ref = CurrentSpe Then
+            SetCurrentCalib(s.CalibA, s.CalibB, s.CalibC)
+            Form_Main.Show_Current()
+        End If
         If Form_buffer.Visible AndAlso Form_buffer.N = BS_Ref Then Form_buffer.Pick(BS_Ref)
         Redraw(False)
     End Sub

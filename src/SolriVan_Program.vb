@@ -133,11 +133,17 @@ Public Module SolriVan_Program
         Spectrometer.mCalib_Active = CBool(If(ini.ContainsKey("CalibActive"), ini("CalibActive"), "False"))
         Form_Calib.btn_Active.Checked = Spectrometer.mCalib_Active
         Form_Main.btn_Cal.Checked = Spectrometer.mCalib_Active
-        Dim a = SpeCur.CalibA, b = SpeCur.CalibB, c = SpeCur.CalibC
+        SetCurrentCalib(SpeCur.CalibA, SpeCur.CalibB, SpeCur.CalibC)
+        Form_Main.Show_Current()
+    End Sub
+
+    ''' <summary>The current measurement's calibration, shown in the calibration window.</summary>
+    Friend Sub SetCurrentCalib(ByVal a As Single, ByVal b As Single, ByVal c As Single)
+        SpeCur.CalibA = a : SpeCur.CalibB = b : SpeCur.CalibC = c
+        Spectrometer.mCalibA = a : Spectrometer.mCalibB = b : Spectrometer.mCalibC = c
         Form_Calib.txt_C.NumericValue = c
         Form_Calib.txt_B.NumericValue = b
         Form_Calib.txt_A.NumericValue = a * 10000000.0R
-        Form_Main.Show_Current()
     End Sub
 
 #End Region

@@ -381,10 +381,7 @@ Friend Class cSpectrum
         End If
         CalibA = a : CalibB = b : CalibC = c
         If ID = CurrentSpe Then
-            Form_Calib.txt_C.NumericValue = c
-            Form_Calib.txt_B.NumericValue = b
-            Form_Calib.txt_A.NumericValue = a * 10000000.0R
-            Spectrometer.mCalibA = a : Spectrometer.mCalibB = b : Spectrometer.mCalibC = c
+            SetCurrentCalib(a, b, c)
         Else
             CalibOverride = True
             CalibOntop = False
