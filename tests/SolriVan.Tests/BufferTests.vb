@@ -234,4 +234,38 @@ Public Class BufferTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ProcessingButtons_SetTheBuffer_AndSettlePutsItOnTheCurrentCalibration()
+        Ui.Run(Sub()
+                   IO.File.WriteAllLines(IO.Path.Combine(DataDir, "Ref8.tms"), {"LT=10", "0 0", "2 10", "4 20", "6 30", "8 40", "10 50", "[BG]", "1", "1", "1", "1", "1", "1"})
+                   Spectrum(15).Valid = False
+                   With App.Form_buffer
+                       .Pick(15)
+                       Dim s = Spectrum(15)
+                       Click(.btn_ResComp) : Assert.Equal(.btn_ResComp.Checked, s.ResolutionCompensation)
+                       Click(.btn_BGFilter) : Assert.Equal(.btn_BGFilter.Checked, s.BGfiltered)
+                       Click(.btn_BGShow) : Assert.Equal(.btn_BGShow.Checked, s.BGShow)
+                       Click(.btn_AutoAdjXY) : Assert.Equal(.btn_AutoAdjXY.Checked, s.AutoAdjXY)
+                       If .btn_UseEne.Checked Then Click(.btn_UseEne)
+                       Click(.btn_UseEne)
+                       Assert.True(s.UseEne)
+                       Assert.Equal(25.0, s.BinToEnergy(2.5), 6)
+                       Click(.btn_UseEne)
+                       ' Load reads the file again.
+                       s.Spe(0) = 99
+                       Click(.btn_load)
+                       Assert.Equal(0.0F, s.Spe(0))
+                       Assert.Equal({1.0F, 1, 1, 1, 1, 1}, s.SpeBGa)
+                       ' Settle: counts of a buffer at 2 keV a bin, put on the current 1 keV a bin.
+                       Spectrometer.mCalib_Active = False
+                       s.CalibOverride = True : s.CalibOntop = False : s.CalibA = 0 : s.CalibB = 2 : s.CalibC = 0 : s.Ofs_X = 0 : s.Ofs_Y = 0
+                       Click(.btn_Settle)
+                       Assert.Equal({0.0F, 1, 2, 3, 4, 5}, s.Spe)
+                       Assert.False(s.CalibOverride)
+                       Assert.Equal(3.0, s.BinToEnergy(3), 6)
+                       .Close()
+                   End With
+               End Sub)
+    End Sub
+
 End Class
