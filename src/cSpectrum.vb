@@ -117,7 +117,7 @@ Friend Class cSpectrum
         Dim n = data.Length
         If n = 0 Then Return 0
         If x < 0 Or x > n - 1 Then
-            If Not Extend Or n < 2 Then Return If(x < 0 Or x > n - 1, 0, data(0))
+            If Not Extend Or n < 2 Then Return 0
             Dim j = If(x < 0, 0, n - 2)
             Return data(j) + (data(j + 1) - data(j)) * (x - j)
         End If
