@@ -57,7 +57,7 @@ Partial Public Class Form_Refs
             btn_C2.ClickButtonArea, btn_C3.ClickButtonArea, btn_C4.ClickButtonArea, btn_C5.ClickButtonArea, btn_C6.ClickButtonArea,
             btn_C7.ClickButtonArea, btn_C8.ClickButtonArea, btn_C9.ClickButtonArea, btn_C10.ClickButtonArea, btn_C11.ClickButtonArea
         Dim slot = CInt(CType(Sender, Control).AccessibleName)
-        Form_color.Pick(If(slot = 0, 11, If(slot = 11, 1 + SpeCur.GraphType, slot + 107)))
+        Form_color.Pick(Form_color.SpectrumSlot(SlotSpectrum(slot)))
     End Sub
 
     Private Sub btn_F_ClickButtonArea(Sender As Object, e As EventArgs) Handles btn_F0.ClickButtonArea, btn_F1.ClickButtonArea,

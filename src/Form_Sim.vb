@@ -2944,7 +2944,7 @@ Partial Public Class Form_Sim
     Private Sub btn_C_MouseClick(sender As Object, e As MouseEventArgs) Handles btn_C1.MouseClick, btn_C2.MouseClick, btn_C3.MouseClick,
             btn_C4.MouseClick, btn_C5.MouseClick, btn_C6.MouseClick, btn_C7.MouseClick, btn_C8.MouseClick, btn_C9.MouseClick, btn_C10.MouseClick
         Dim n = CInt(CType(sender, Control).AccessibleName)
-        Form_color.Pick(If(n = 1, 11, If(n <= 7, 200 + n, 100 + n)))
+        Form_color.Pick(Form_color.SpectrumSlot(n))
     End Sub
 
     ''' <summary>A right click restores the factory value, kept in AccessibleDescription.</summary>

@@ -21,6 +21,13 @@ Partial Public Class Form_color
         Return Nc
     End Function
 
+    ''' <summary>The colour slot of spectrum n, the inverse of SlotSpectrum.</summary>
+    Friend Shared Function SpectrumSlot(ByVal n As Integer) As Integer
+        If n = CurrentSpe Then Return 1 + SpeCur.GraphType
+        If n = 1 Then Return 11
+        Return If(n <= 7, 200 + n, 100 + n)
+    End Function
+
     ''' <summary>Asks for the colour of a slot and applies it.</summary>
     Friend Sub Pick(ByVal Nc As Integer)
         Dim n = SlotSpectrum(Nc)

@@ -125,7 +125,7 @@ Public Module SolriVan_Program
         Main_Refbtns(2) = Form_Sim.btn_Refx2
         Main_Refbtns(3) = Form_Sim.btn_Refx3
         For n = 0 To 17
-            Form_color.Apply(If(n = 0, 1, If(n = 1, 11, If(n <= 7, 200 + n, 100 + n))), Spectrum(n).GraphColor)
+            Form_color.Apply(Form_color.SpectrumSlot(n), Spectrum(n).GraphColor)
         Next
 
         EventsAreEnabled = True

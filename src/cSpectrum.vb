@@ -309,11 +309,15 @@ Friend Class cSpectrum
         End Try
     End Sub
 
+    Private Shared Function SettingField(ByVal name As String) As Reflection.FieldInfo
+        Return GetType(cSpectrum).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    End Function
+
     ''' <summary>Reads the settings that a .tmi file holds; other keys are left.</summary>
     Friend Sub LoadSettings(ByVal path As String)
         For Each kv In Read_INI(path)
             If Array.IndexOf(SettingNames, kv.Key) < 0 Then Continue For
-            Dim f = GetType(cSpectrum).GetField(kv.Key, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim f = SettingField(kv.Key)
             If f.FieldType Is GetType(Color) Then
                 f.SetValue(Me, Color.FromArgb(Integer.Parse(kv.Value, Inv)))
             Else
@@ -328,7 +332,7 @@ Friend Class cSpectrum
     Friend Function SettingsLines() As List(Of String)
         Dim lines As New List(Of String)
         For Each n In SettingNames
-            Dim v = GetType(cSpectrum).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Me)
+            Dim v = SettingField(n).GetValue(Me)
             If TypeOf v Is Color Then v = CType(v, Color).ToArgb
             lines.Add(n & "=" & Convert.ToString(v, Inv).Replace(vbCr, " ").Replace(vbLf, " "))
         Next
@@ -387,10 +391,8 @@ Friend Class cSpectrum
             CalibOntop = False
         End If
         If WithSettings Then
-            For Each l In s.SettingsLines()
-                Dim i = l.IndexOf("="c)
-                Dim f = GetType(cSpectrum).GetField(l.Substring(0, i), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                f.SetValue(Me, f.GetValue(s))
+            For Each key In SettingNames
+                SettingField(key).SetValue(Me, SettingField(key).GetValue(s))
             Next
         End If
         Valid = True
