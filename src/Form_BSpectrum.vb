@@ -1,7 +1,16 @@
 Partial Public Class Form_BSpectrum
 
-    ''' <summary>The buffer the chosen file is loaded into.</summary>
-    Friend BS_Ref As Integer = 0
+    Private mBS_Ref As Integer = 0
+    ''' <summary>The buffer the chosen file is loaded into; setting it lists the files again.</summary>
+    Friend Property BS_Ref As Integer
+        Get
+            Return mBS_Ref
+        End Get
+        Set(value As Integer)
+            mBS_Ref = value
+            ListFiles()
+        End Set
+    End Property
 
     Public Sub New()
         InitializeComponent()
@@ -13,8 +22,7 @@ Partial Public Class Form_BSpectrum
     End Sub
 
     ''' <summary>Lists the spectrum files of DataDir.</summary>
-    Private Sub Form_BSpectrum_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
-        If Not Visible Then Return
+    Private Sub ListFiles()
         Text = "Load into " & Spectrum(BS_Ref).Name
         lbl_Dir.Text = DataDir
         lst_Files.Items.Clear()

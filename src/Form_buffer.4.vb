@@ -135,7 +135,7 @@ Partial Public Class Form_buffer
                     .File = System.IO.Path.Combine(DataDir, .Name & ".tms")
                     .Save("", True, -1)
                     .INIpath = System.IO.Path.Combine(DataDir, .Name & ".tmi")
-                    Save_INI(.INIpath, "", False)
+                    Save_INI(.INIpath, "", True)
                 End With
                 Pick(N)
 

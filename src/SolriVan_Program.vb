@@ -179,12 +179,12 @@ Public Module SolriVan_Program
 
     ''' <summary>
     ''' Writes the current measurement's settings (key=value lines) to path, under a [section]
-    ''' line when section is given, after what the file holds when Append.
+    ''' line when section is given, after what the file holds when Append. The spectrum's own
+    ''' settings are written by cSpectrum.Save.
     ''' </summary>
     Friend Sub Save_INI(ByVal path As String, ByVal section As String, ByVal Append As Boolean)
         Dim lines As New List(Of String)
         If section <> "" Then lines.Add("[" & section & "]")
-        lines.AddRange(SpeCur.SettingsLines())
         lines.Add("CalibActive=" & Spectrometer.mCalib_Active.ToString)
         lines.Add("MCA_LL=" & MCA_LL.ToString(CultureInfo.InvariantCulture))
         lines.Add("MCA_UL=" & MCA_UL.ToString(CultureInfo.InvariantCulture))

@@ -6,7 +6,15 @@ Friend Class cSpectrometer
     Friend mCalibA As Single = 0
     Friend mCalibB As Single = 1
     Friend mCalibC As Single = 0
-    Friend mCalib_Active As Boolean = False
+    ''' <summary>The calibration window's Active button holds whether the calibration is active.</summary>
+    Friend Property mCalib_Active As Boolean
+        Get
+            Return Form_Calib.btn_Active.Checked
+        End Get
+        Set(value As Boolean)
+            Form_Calib.btn_Active.Checked = value
+        End Set
+    End Property
 
     ''' <summary>Selected energy (keV) and counts, and the selected bin of SpeFocused.</summary>
     Friend SelectedX As Double = 0

@@ -51,7 +51,7 @@ Friend Class cSpectrum
     Friend BGsub As Boolean = False
     Friend BG As Integer = 1
     Friend SpeBGa() As Single
-    ''' <summary>The background on this spectrum's bins, scaled; Nothing = to be made again.</summary>
+    ''' <summary>The background on this spectrum's bins, scaled, as Prepare last made it.</summary>
     Friend SpeBG() As Single
     Friend BGfiltered As Boolean = False
     Friend BGShow As Boolean = False
@@ -68,17 +68,28 @@ Friend Class cSpectrum
 
     Friend Recalc As Boolean = True
     Friend RecalcCache As Boolean = True
+    Private mSpeCache(), mSpeEx() As Single
     ''' <summary>What is drawn: offsets, background subtraction, compensation, filter applied.</summary>
-    Friend SpeCache() As Single
+    Friend ReadOnly Property SpeCache As Single()
+        Get
+            Prepare()
+            Return mSpeCache
+        End Get
+    End Property
     ''' <summary>Background subtracted.</summary>
-    Friend SpeEx() As Single
+    Friend ReadOnly Property SpeEx As Single()
+        Get
+            Prepare()
+            Return mSpeEx
+        End Get
+    End Property
     ''' <summary>On the fixed energy grid (FixedEnergyStep keV a point), for the simulator.</summary>
     Friend SpeS() As Single = New Single() {}
 
     Private Shared ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
     ''' <summary>The settings a .tmi file holds.</summary>
     Private Shared ReadOnly SettingNames() As String = {"CalibA", "CalibB", "CalibC", "CalibOverride", "CalibOntop", "UseEne",
-        "MinEnergy", "MaxEnergy", "GraphType", "GraphWidth", "GraphColor", "SubGraphColor", "Show", "Filtered", "IIRFilter", "Raw",
+        "MinEnergy", "MaxEnergy", "GraphType", "GraphWidth", "GraphColor", "SubGraphColor", "Filtered", "IIRFilter", "Raw",
         "Hidefiltered", "BGsub", "BG", "BGfiltered", "BGShow", "AdjY", "AutoAdjXY", "Ofs_X", "Ofs_Y", "ResolutionCompensation",
         "ResCompSize", "ResCompCenter", "ResCompLeft", "ResCompRight", "Note"}
 
@@ -200,20 +211,20 @@ Friend Class cSpectrum
     ''' <summary>Makes SpeEx and SpeCache again when something changed.</summary>
     Friend Sub Prepare()
         If Not Valid OrElse Spe Is Nothing Then Return
-        If Not (Recalc Or RecalcCache Or SpeCache Is Nothing) Then Return
+        If Not (Recalc Or RecalcCache Or mSpeCache Is Nothing) Then Return
         Dim d = Shifted(Spe)
-        If (BGsub Or BGShow) AndAlso SpeBG Is Nothing Then SpeBG = MakeBackground()
+        If BGsub Or BGShow Then SpeBG = MakeBackground()
         If BGsub AndAlso SpeBG IsNot Nothing Then
-            SpeEx = New Single(d.Length - 1) {}
+            mSpeEx = New Single(d.Length - 1) {}
             For i = 0 To d.Length - 1
-                SpeEx(i) = d(i) - SpeBG(i)
+                mSpeEx(i) = d(i) - SpeBG(i)
             Next
-            d = SpeEx
+            d = mSpeEx
         Else
-            SpeEx = d
+            mSpeEx = d
         End If
         If ResolutionCompensation Then d = ResComp(d)
-        SpeCache = If(Filtered, IIR(d, IIRFilter), d)
+        mSpeCache = If(Filtered, IIR(d, IIRFilter), d)
         Recalc = False
         RecalcCache = False
     End Sub

@@ -142,6 +142,10 @@ Public Class BufferTests
                        Assert.Equal(SpeCur.Spe, Spectrum(13).Spe)
                        Assert.True(IO.File.Exists(IO.Path.Combine(DataDir, "Ref6.tms")))
                        Assert.True(IO.File.Exists(IO.Path.Combine(DataDir, "Ref6.tmi")))
+                       ' Load gives the buffer back as it was copied.
+                       Dim c = Spectrum(13).GraphColor.ToArgb
+                       Click(.btn_load)
+                       Assert.True(Spectrum(13).CalibOverride And Spectrum(13).GraphColor.ToArgb = c And Spectrum(13).Show = .btn_Buf_Show.Checked)
                        ' Copy from another buffer, then save it under its own name.
                        .Pick(14)
                        .cmb_CopyFrom.SelectedIndex = 12
@@ -156,6 +160,9 @@ Public Class BufferTests
                        Click(.btn_GenSpecSim)
                        Assert.Equal(60, Spectrum(14).SpeS.Length)
                        Assert.Equal(CSng(Spectrum(14).Spe(9) / 30), Spectrum(14).SpeS(3), 4)
+                       ' Filtered but never drawn.
+                       Spectrum(14).Filtered = True
+                       Click(.btn_GenSpecSim)
                        Spectrum(14).Spe(0) = 99
                        Click(.btn_BackToCurrent)
                        Assert.Equal(99.0F, SpeCur.Spe(0))
@@ -210,6 +217,9 @@ Public Class BufferTests
                    App.Form_color.Apply(2, Color.Black)
                    Assert.Equal(Color.Black, SpeCur.pen.Color)
                    Assert.Equal(Color.Black, Refs_btnCs(11).BackColor)
+                   ' Th Ser has no References slot.
+                   App.Form_color.Apply(207, Color.Green)
+                   Assert.NotEqual(Color.Green, Refs_btnCs(0).BackColor)
                End Sub)
     End Sub
 
@@ -228,6 +238,12 @@ Public Class BufferTests
                        Assert.True(Spectrum(16).Valid)
                        Assert.Equal(20, Spectrum(16).Spe.Length)
                        Assert.Equal(5.0, Spectrum(16).LT)
+                       ' Browse again, while it is open, for another buffer.
+                       MakeSpectrumFile("newer", 5, Function(i) 1)
+                       App.Form_buffer.Pick(17)
+                       Click(App.Form_buffer.btn_Browse)
+                       Assert.Equal("Load into Ref10", .Text)
+                       Assert.Contains("newer.tms", .lst_Files.Items.Cast(Of String))
                        .Close()
                    End With
                    App.Form_buffer.Close()

@@ -27,6 +27,12 @@ Public Class CoreTests
                    ' Inactive: the factory values, bin = keV.
                    Click(App.Form_Calib.btn_Active)
                    Assert.Equal(10.0, SpeCur.BinToEnergy(10), 6)
+                   ' The buffer window's Active button on the current spectrum is the same switch.
+                   App.Form_buffer.Pick(CurrentSpe)
+                   Click(App.Form_buffer.btn_CalibOverride)
+                   Assert.Equal(25 + 13.25 * 10, SpeCur.BinToEnergy(10), 3)
+                   Click(App.Form_buffer.btn_CalibOverride)
+                   App.Form_buffer.Close()
                    App.Form_Calib.Hide()
                End Sub)
     End Sub
@@ -92,17 +98,17 @@ Public Class CoreTests
                    Assert.Equal({7.0F, 7, 7, 7}, s.SpeEx)
                    Assert.Equal(s.SpeEx, s.SpeCache)
 
-                   s.AutoAdjXY = True : s.SpeBG = Nothing : s.Recalc = True
+                   s.AutoAdjXY = True : s.Recalc = True
                    s.Prepare()
                    Assert.Equal({8.0F, 8, 8, 8}, s.SpeEx)
 
-                   s.AutoAdjXY = False : s.AdjY = 1 : s.BG = -1 : s.SpeBGa = {4, 3, 2, 1} : s.SpeBG = Nothing : s.Recalc = True
+                   s.AutoAdjXY = False : s.AdjY = 1 : s.BG = -1 : s.SpeBGa = {4, 3, 2, 1} : s.Recalc = True
                    s.Ofs_Y = 1
                    s.Prepare()
                    Assert.Equal({7.0F, 8, 9, 10}, s.SpeEx)
 
                    ' No background to be had: nothing is subtracted.
-                   s.SpeBGa = Nothing : s.SpeBG = Nothing : s.Recalc = True
+                   s.SpeBGa = Nothing : s.Recalc = True
                    s.Prepare()
                    Assert.Equal({11.0F, 11, 11, 11}, s.SpeCache)
                End Sub)
