@@ -9,22 +9,28 @@ Partial Public Class Form_Adv
         e.Cancel = True
     End Sub
 
-    ''' <summary>Shows the current values.</summary>
-    Private Sub Group_Adv_Enter(sender As Object, e As EventArgs) Handles Group_Adv.Enter, Me.VisibleChanged
+    ''' <summary>Shows the current values; a value typed and not set stays until the window is shown again.</summary>
+    Private Sub Form_Adv_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Not Visible Then Return
         Dim was = EventsAreEnabled
         EventsAreEnabled = False
         txt_Energy.NumericValue = FWHM_Energy
         txt_FWHM_keV.NumericValue = FWHM_keV
+        btn_Adv_FWHMSetBase.BorderColor = Color.Gray
         txt_Adv_FineDivision.NumericValue = FineDivision
         txt_Adv_BGWidth.NumericValue = BGPen.Width
         txt_Adv_BG_Color.Text = If(BGPen.Color.IsNamedColor, BGPen.Color.Name, Hex(BGPen.Color.ToArgb))
         btn_Adv_Debug.Checked = DebugOn
+        EventsAreEnabled = was
+        Group_Adv_Enter(sender, e)
+    End Sub
+
+    ''' <summary>Shows the calibration and the settings file, which other windows change.</summary>
+    Private Sub Group_Adv_Enter(sender As Object, e As EventArgs) Handles Group_Adv.Enter
         txt_C.NumericValue = Spectrometer.mCalibC
         txt_B.NumericValue = Spectrometer.mCalibB
         txt_A.NumericValue = Spectrometer.mCalibA * 10000000.0R
         txt_Adv_INI.Text = If(FileExists(SpeCur.INIpath), IO.File.ReadAllText(SpeCur.INIpath), "")
-        EventsAreEnabled = was
     End Sub
 
 #Region "Folders"

@@ -21,11 +21,12 @@ Public Module Module_Utils
     End Function
 
     ''' <summary>
-    ''' The keys every window shares; True when handled. Escape hides a window other than the
-    ''' main one and gives the focus back to the main window.
+    ''' The keys every window shares; True when handled. Escape ends a dialog as a cancel, and
+    ''' hides another window other than the main one and gives the focus back to the main window.
     ''' </summary>
     Friend Function Common_keys(ByVal keyData As Keys, ByVal f As Form) As Boolean
         If keyData = Keys.Escape AndAlso f IsNot Form_Main Then
+            If f.Modal Then f.DialogResult = DialogResult.Cancel : Return True
             f.Hide()
             Form_Main.Activate()
             Return True

@@ -131,7 +131,6 @@ Public Module SolriVan_Program
         EventsAreEnabled = True
         ' The calibration window shows the current spectrum's calibration.
         Spectrometer.mCalib_Active = CBool(If(ini.ContainsKey("CalibActive"), ini("CalibActive"), "False"))
-        Form_Calib.btn_Active.Checked = Spectrometer.mCalib_Active
         Form_Main.btn_Cal.Checked = Spectrometer.mCalib_Active
         SetCurrentCalib(SpeCur.CalibA, SpeCur.CalibB, SpeCur.CalibC)
         Form_Main.Show_Current()

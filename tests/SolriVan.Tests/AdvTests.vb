@@ -36,18 +36,28 @@ Public Class AdvTests
     Public Sub Backup_CopiesTheFilesThePickListChooses()
         Ui.Run(Sub()
                    MakeSpectrumFile("Ref10", 5, Function(i) 1)
-                   For Each chosen In {"Ref10.tms", "All"}
+                   ' Escape cancels, and a later Select still copies.
+                   For Each chosen In {"Escape", "Ref10.tms", "All"}
                        Dim answer As New Timer With {.Interval = 100}
                        AddHandler answer.Tick, Sub()
                                                    answer.Stop()
                                                    With App.Form_chkbox
-                                                       .cbox.SetItemChecked(.cbox.Items.IndexOf(chosen), True)
-                                                       Click(.btn_chkbox_select)
+                                                       .cbox.SetItemChecked(.cbox.Items.IndexOf(If(chosen = "Escape", "Ref10.tms", chosen)), True)
+                                                       If chosen = "Escape" Then
+                                                           GetType(Form_chkbox).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(App.Form_chkbox, New Object() {New Message, Keys.Escape})
+                                                       Else
+                                                           Click(.btn_chkbox_select)
+                                                       End If
                                                    End With
                                                End Sub
                        answer.Start()
                        Click(App.Form_Adv.btn_Backup)
                        Assert.Equal("All", App.Form_chkbox.cbox.Items(0))
+                       If chosen = "Escape" Then
+                           Assert.Empty(IO.Directory.GetDirectories(DataDir, "Backup_*"))
+                           Assert.True(App.Form_Main.Enabled And App.Form_Adv.Enabled And Not App.Form_chkbox.Visible)
+                           Continue For
+                       End If
                        Dim dest = IO.Directory.GetDirectories(DataDir, "Backup_*").Single
                        Dim copied = IO.Directory.GetFiles(dest).Select(Function(f) IO.Path.GetFileName(f)).OrderBy(Function(f) f).ToArray
                        If chosen = "All" Then
@@ -79,9 +89,14 @@ Public Class AdvTests
                        .txt_Energy.Text = "1000"
                        .txt_FWHM_keV.Text = "80"
                        Assert.Equal(Color.Red, .btn_Adv_FWHMSetBase.BorderColor)
+                       ' Mono raises the group's Enter on each focus move inside it.
+                       Raise(.Group_Adv, "OnEnter", EventArgs.Empty)
                        Click(.btn_Adv_FWHMSetBase)
                        Assert.Equal(1000.0, FWHM_Energy)
                        Assert.Equal(80.0, FWHM_keV)
+                       ' Shown again: the base in use, not a value typed and not set.
+                       .txt_FWHM_keV.Text = "5" : .Hide() : .Show()
+                       Assert.True(.txt_FWHM_keV.NumericValue = 80 And .btn_Adv_FWHMSetBase.BorderColor = Color.Gray)
                        Click(.btn_Adv_Debug)
                        Assert.True(DebugOn)
                        Log("a line", "")
