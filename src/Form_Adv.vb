@@ -94,7 +94,6 @@ Partial Public Class Form_Adv
             .Origine = IO.Path.GetFileName(path)
             .Valid = True
             .Recalc = True
-            .SpeBG = Nothing
         End With
         Redraw(False)
     End Sub

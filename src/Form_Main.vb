@@ -170,7 +170,6 @@ Partial Public Class Form_Main
             .Save(IO.Path.Combine(DataDir, .Name & ".tms"), True, -1)
         End With
         For Each s In Spectrum
-            s.SpeBG = Nothing
             s.RecalcCache = True
         Next
         Redraw(False)
@@ -198,7 +197,6 @@ Partial Public Class Form_Main
     Private Sub txt_PI_Energy_TextChanged(sender As Object, e As EventArgs) Handles txt_PI_Energy.TextChanged
         If Not EventsAreEnabled OrElse Not SpeCur.Valid Then Return
         SpeFocused = SpeCur
-        SpeCur.Prepare()
         Dim bin = CInt(Math.Round(SpeCur.EnergyToBinSpe(txt_PI_Energy.NumericValue)))
         Dim y As Double = If(0 <= bin And bin < SpeCur.SpeCache.Length, SpeCur.SpeCache(bin), 0)
         Spectrometer.SetSelectedBinFromX(txt_PI_Energy.NumericValue, y)

@@ -216,7 +216,6 @@ Public Module SolriVan_Program
         g.Clear(Color.White)
         If RecalcPoints Then
             For Each s In Spectrum
-                s.SpeBG = Nothing
                 s.Recalc = True
             Next
             SpecSimCalc = True

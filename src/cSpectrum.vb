@@ -260,7 +260,7 @@ Friend Class cSpectrum
         CalibOverride = False : CalibOntop = False : UseEne = False
         CalibA = 0 : CalibB = 1 : CalibC = 0
         Ofs_X = 0 : Ofs_Y = 0
-        SpeBG = Nothing : Recalc = True
+        Recalc = True
         Redraw(False)
     End Sub
 
@@ -313,7 +313,6 @@ Friend Class cSpectrum
             If Ene Is Nothing Then UseEne = False
             Valid = True
             Recalc = True
-            SpeBG = Nothing
             LastBinIndex = Spe.Length - 1
         Catch ex As Exception When TypeOf ex Is IOException Or TypeOf ex Is FormatException Or TypeOf ex Is InvalidDataException Or TypeOf ex Is UnauthorizedAccessException
             If Not Quiet Then MsgBox("Cannot load " & path & ": " & ex.Message, MsgBoxStyle.Exclamation)
@@ -408,7 +407,6 @@ Friend Class cSpectrum
         End If
         Valid = True
         Recalc = True
-        SpeBG = Nothing
     End Sub
 
 #End Region
