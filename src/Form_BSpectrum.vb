@@ -36,12 +36,16 @@ Partial Public Class Form_BSpectrum
         If lst_Files.SelectedItem Is Nothing Then Return
         Dim s = Spectrum(BS_Ref)
         s.Load(IO.Path.Combine(DataDir, CStr(lst_Files.SelectedItem)), True, False)
-        If Not s.Valid Then Return
-        If BS_Ref = CurrentSpe Then
-            SetCurrentCalib(s.CalibA, s.CalibB, s.CalibC)
+        If s.Valid Then ShowLoaded(BS_Ref)
+    End Sub
+
+    ''' <summary>Shows buffer n as just loaded: on the graph, in the buffer window and, for the current one, in the calibration and main windows.</summary>
+    Friend Sub ShowLoaded(ByVal n As Integer)
+        If n = CurrentSpe Then
+            SetCurrentCalib(SpeCur.CalibA, SpeCur.CalibB, SpeCur.CalibC)
             Form_Main.Show_Current()
         End If
-        If Form_buffer.Visible AndAlso Form_buffer.N = BS_Ref Then Form_buffer.Pick(BS_Ref)
+        If Form_buffer.Visible AndAlso Form_buffer.N = n Then Form_buffer.Pick(n)
         Redraw(False)
     End Sub
 

@@ -54,7 +54,7 @@ Partial Public Class Form_buffer
 
             ' Detector
         ElseIf N = CurrentSpe Then
-            btn_Buf_Show.Checked = True
+            btn_Buf_Show.Checked = SpeN.Show
             btn_Copy_Current.Enabled = False
             btn_Color.BackColor = Form_Refs.btn_C11.BackColor
             btn_CalibOverride.Text = "Active"

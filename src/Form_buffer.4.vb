@@ -26,6 +26,8 @@ Partial Public Class Form_buffer
                     Sim_btns(N).Checked = btn_Buf_Show.Checked
                 ElseIf (N <> 0) AndAlso (0 <= nref AndAlso nref <= 10) Then
                     Refs_btns(nref).Checked = btn_Buf_Show.Checked
+                ElseIf N = CurrentSpe Then
+                    Refs_btns(11).Checked = btn_Buf_Show.Checked
                 End If
                 If Ref123 Then
                     Main_Refbtns(nref).Checked = btn_Buf_Show.Checked
@@ -152,6 +154,7 @@ Partial Public Class Form_buffer
 
             Case 15      ' Load
                 SpeN.Load("", True, False)
+                Form_BSpectrum.ShowLoaded(N)
 
             Case 16      ' Save
                 SpeN.Save("", True, -1)
@@ -165,6 +168,7 @@ Partial Public Class Form_buffer
 
             Case 19      'Settle >>>  Use makeout to make a better calibration (use "only use active as energy markers")
                 SpeN.settle()
+                Pick(N)
 
             Case 20     ' Interpolate
                 Dim s() As Single

@@ -247,7 +247,7 @@ Public Module SolriVan_Program
             If i = SpecSimResult Then
                 If Not Form_Sim.btn_Active.Checked Then Continue For
                 If SpecSimCalc Then Form_Sim.CalcSpecSim()
-            ElseIf i <> CurrentSpe AndAlso Not s.Show Then
+            ElseIf Not s.Show Then
                 Continue For
             End If
             If Not s.Valid Then Continue For

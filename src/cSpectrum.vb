@@ -257,6 +257,7 @@ Friend Class cSpectrum
             y(i) = CSng(Interp(data, EnergyToBinSpe(Spectrometer.BinToEnergy(i))))
         Next
         Spe = y
+        Count = Spe.Sum(Function(c) CDbl(c))
         CalibOverride = False : CalibOntop = False : UseEne = False
         CalibA = 0 : CalibB = 1 : CalibC = 0
         Ofs_X = 0 : Ofs_Y = 0
@@ -336,6 +337,8 @@ Friend Class cSpectrum
         Next
         pen = New Pen(GraphColor, GraphWidth)
         If 2 <= ID And ID <= 7 Then SpecSimPens(ID) = New Pen(SubGraphColor, GraphWidth)
+        ' Every window's colour buttons of this buffer show the colour read (at start, Init applies it).
+        If EventsAreEnabled Then Form_color.Apply(Form_color.SpectrumSlot(ID), GraphColor)
     End Sub
 
     ''' <summary>The key=value lines of this spectrum's settings.</summary>

@@ -8,6 +8,19 @@ Public Class BufferTests
         Return CBool(GetType(Form_buffer).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(App.Form_buffer, New Object() {m, k}))
     End Function
 
+    ''' <summary>Whether the graph, as DrawGraph paints it, holds a pixel of colour c.</summary>
+    Private Shared Function Drawn(ByVal c As Color) As Boolean
+        Using b As New Bitmap(300, 200), g = Graphics.FromImage(b)
+            DrawGraph(g, 300, 200)
+            For x = 0 To 299
+                For y = 0 To 199
+                    If b.GetPixel(x, y).ToArgb = c.ToArgb Then Return True
+                Next
+            Next
+        End Using
+        Return False
+    End Function
+
     <Fact>
     Public Sub Pick_FromReferencesAndKeys_ShowsThatBuffer()
         Ui.Run(Sub()
@@ -60,6 +73,15 @@ Public Class BufferTests
                        Click(.btn_Buf_Show)
                        Assert.Equal(Spectrum(5).Show, Sim_btns(5).Checked)
                        Assert.Equal(Spectrum(5).Show, .btn_Buf_Show.Checked)
+                       ' The current spectrum too: Show off hides its curve, and a pick keeps it off.
+                       MakeSpectrumFile("Current", 100, Function(i) 5)
+                       SpeCur.Load(IO.Path.Combine(DataDir, "Current.tms"), True, True)
+                       .Pick(CurrentSpe)
+                       Click(.btn_Buf_Show)
+                       .Pick(CurrentSpe)
+                       Assert.False(SpeCur.Show Or Refs_btns(11).Checked Or .btn_Buf_Show.Checked Or Drawn(SpeCur.pen.Color))
+                       Click(.btn_Buf_Show)
+                       Assert.True(Drawn(SpeCur.pen.Color))
                        .Close()
                    End With
                End Sub)
@@ -144,8 +166,10 @@ Public Class BufferTests
                        Assert.True(IO.File.Exists(IO.Path.Combine(DataDir, "Ref6.tmi")))
                        ' Load gives the buffer back as it was copied.
                        Dim c = Spectrum(13).GraphColor.ToArgb
+                       App.Form_color.Apply(113, Color.Lime)
                        Click(.btn_load)
                        Assert.True(Spectrum(13).CalibOverride And Spectrum(13).GraphColor.ToArgb = c And Spectrum(13).Show = .btn_Buf_Show.Checked)
+                       Assert.True(.btn_Color.BackColor.ToArgb = c And Refs_btnCs(6).BackColor.ToArgb = c)
                        ' Copy from another buffer, then save it under its own name.
                        .Pick(14)
                        .cmb_CopyFrom.SelectedIndex = 12
@@ -274,11 +298,16 @@ Public Class BufferTests
                        Assert.Equal({1.0F, 1, 1, 1, 1, 1}, s.SpeBGa)
                        ' Settle: counts of a buffer at 2 keV a bin, put on the current 1 keV a bin.
                        Spectrometer.mCalib_Active = False
-                       s.CalibOverride = True : s.CalibOntop = False : s.CalibA = 0 : s.CalibB = 2 : s.CalibC = 0 : s.Ofs_X = 0 : s.Ofs_Y = 0
+                       s.CalibOverride = True : s.CalibOntop = False : s.CalibA = 0 : s.CalibB = 2 : s.CalibC = 0 : s.Ofs_X = 0
+                       .txt_Y.Text = "1"
                        Click(.btn_Settle)
-                       Assert.Equal({0.0F, 1, 2, 3, 4, 5}, s.Spe)
+                       Assert.Equal({1.0F, 2, 3, 4, 5, 6}, s.Spe)
                        Assert.False(s.CalibOverride)
                        Assert.Equal(3.0, s.BinToEnergy(3), 6)
+                       ' The window shows the offsets in use and the settled count; Load shows the file's again.
+                       Assert.True(.txt_Y.Text = "0" And .Text.Contains(" 21 cts"))
+                       Click(.btn_load)
+                       Assert.Contains(" 30 cts", .Text)
                        .Close()
                    End With
                End Sub)
