@@ -74,7 +74,7 @@ Public Class BufferTests
                        Assert.Equal(Spectrum(5).Show, Sim_btns(5).Checked)
                        Assert.Equal(Spectrum(5).Show, .btn_Buf_Show.Checked)
                        ' The current spectrum too: Show off hides its curve, and a pick keeps it off.
-                       MakeSpectrumFile("Current", 100, Function(i) 5)
+                       MakeSpectrumFile("Current", 100, Function(i) GraphMaxY / 2)
                        SpeCur.Load(IO.Path.Combine(DataDir, "Current.tms"), True, True)
                        .Pick(CurrentSpe)
                        Click(.btn_Buf_Show)
