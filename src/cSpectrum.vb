@@ -335,10 +335,14 @@ Friend Class cSpectrum
                 f.SetValue(Me, Convert.ChangeType(kv.Value, f.FieldType, Inv))
             End If
         Next
-        pen = New Pen(GraphColor, GraphWidth)
-        If 2 <= ID And ID <= 7 Then SpecSimPens(ID) = New Pen(SubGraphColor, GraphWidth)
-        ' Every window's colour buttons of this buffer show the colour read (at start, Init applies it).
-        If EventsAreEnabled Then Form_color.Apply(Form_color.SpectrumSlot(ID), GraphColor)
+        ' The pens and every window's colour buttons of this buffer take the colour read; at
+        ' start, before the buttons are joined, only the pens, and Init applies it to the buttons.
+        If EventsAreEnabled Then
+            Form_color.Apply(Form_color.SpectrumSlot(ID), GraphColor)
+        Else
+            pen = New Pen(GraphColor, GraphWidth)
+            If 2 <= ID And ID <= 7 Then SpecSimPens(ID) = New Pen(SubGraphColor, GraphWidth)
+        End If
     End Sub
 
     ''' <summary>The key=value lines of this spectrum's settings.</summary>
