@@ -243,9 +243,11 @@ Partial Public Class Form_buffer
         End If
 
 
-        ' The key name's last character picks a buffer. For example, D3 and NumPad3 both give "3".
-        ' Names with modifiers, such as "D3, Shift", end in a letter and are rejected.
+        ' The last character of a digit key's name picks a buffer. For example, D3 and NumPad3 both
+        ' give "3". Other names ending in a digit, such as F1, are rejected, and so are names with
+        ' modifiers, such as "D3, Shift", which end in a letter.
         Dim digit As String = keyData.ToString()
+        If digit.Length > 1 AndAlso Not digit.StartsWith("D") AndAlso Not digit.StartsWith("NumPad") Then Exit Function
         digit = digit.Substring(digit.Length - 1)
 
         ' Exit Function returns False, leaving the key unhandled.

@@ -6,8 +6,8 @@ Friend Class Tr_TextBox
     Protected Overrides ReadOnly Property CreateParams As System.Windows.Forms.CreateParams
         Get
             Dim cp As CreateParams = MyBase.CreateParams
-            ' Assigning replaces every extended style the base set, leaving this single flag.
-            cp.ExStyle = 32
+            ' Adds transparency (WS_EX_TRANSPARENT) to the extended styles the base set.
+            cp.ExStyle = cp.ExStyle Or 32
             Return cp
         End Get
     End Property

@@ -70,6 +70,10 @@ Public Class MainWindowTests
                        .chk_ResCompEnable.Checked = False
                        .txt_UserText.Text = "sample 7"
                        Assert.Equal("sample 7", SpeCur.Note)
+                       ' The note keeps the border it is given beside its own transparency.
+                       .txt_UserText.BorderStyle = BorderStyle.Fixed3D
+                       Assert.True(.txt_UserText.ClientSize.Width < .txt_UserText.Width)
+                       .txt_UserText.BorderStyle = BorderStyle.None
 
                        SpeCur.Filtered = False : SpeCur.Raw = False : SpeCur.BGsub = False
                        Click(.btn_IIR_Filter)
