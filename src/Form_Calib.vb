@@ -176,14 +176,14 @@ Partial Public Class Form_Calib
 
         ' from controls to settings
         ' ------------------------------------------------------------------------------------------------
-        Dim Config As Double = (tk_B.Value / 1000.0#) ^ 2 * 49.0#
+        Dim X As Double = (tk_B.Value / 1000.0#) ^ 2 * 49.0#
         ' Slider position v maps to 1 + 49 * (v / 1000)^2 on the positive side, or its reciprocal
         ' on the negative side. For example, v = 500 gives 13.25 and v = -500 gives 0.0754...,
         ' which is cut to "0.075" by the five character limit.
         If tk_B.Value >= 0 Then
-            txt_B.Text = (1 + Config).ToString
+            txt_B.Text = (1 + X).ToString
         Else
-            txt_B.Text = (1 / (1.0# + Config)).ToString
+            txt_B.Text = (1 / (1.0# + X)).ToString
         End If
         ' Limits the number of maximum characters
         If txt_B.Text.Length > 5 Then txt_B.Text = txt_B.Text.Substring(0, 5)

@@ -159,7 +159,7 @@ Partial Public Class Form_Main
     End Sub
 
     Private Sub btn_UseBkg_ClickButtonArea(Sender As Object, e As EventArgs) Handles btn_UseBkg.ClickButtonArea
-        Form_buffer.USeBKG_Mclick(CurrentSpe, btn_IIR_Filter, btn_UseBkg)
+        Form_buffer.UseBKG_Mclick(CurrentSpe, btn_IIR_Filter, btn_UseBkg)
     End Sub
 
     ''' <summary>The current spectrum becomes the BG buffer and its file.</summary>

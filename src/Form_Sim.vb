@@ -3008,11 +3008,11 @@ Partial Public Class Form_Sim
     End Sub
 
     Private Sub btn_LoadLib_ClickButtonArea(Sender As Object, e As EventArgs) Handles btn_LoadLib.ClickButtonArea
-        Dim lib_ = Read_INI(IO.Path.Combine(DataDir, btn_LoadLib.AccessibleName))
-        If lib_.Count = 0 Then MsgBox("No library " & btn_LoadLib.AccessibleName & " in " & DataDir) : Return
-        If lib_.ContainsKey("btn_LockCs") Then btn_LockCs.Checked = CBool(lib_("btn_LockCs"))
+        Dim library = Read_INI(IO.Path.Combine(DataDir, btn_LoadLib.AccessibleName))
+        If library.Count = 0 Then MsgBox("No library " & btn_LoadLib.AccessibleName & " in " & DataDir) : Return
+        If library.ContainsKey("btn_LockCs") Then btn_LockCs.Checked = CBool(library("btn_LockCs"))
         For Each t In LibBoxes()
-            If lib_.ContainsKey(t.Name) Then t.NumericValue = Double.Parse(lib_(t.Name), Globalization.CultureInfo.InvariantCulture)
+            If library.ContainsKey(t.Name) Then t.NumericValue = Double.Parse(library(t.Name), Globalization.CultureInfo.InvariantCulture)
         Next
     End Sub
 

@@ -76,7 +76,7 @@ Partial Public Class Form_buffer
                 ' reselecting it.
                 If SpeN.BG = N Then reset_UseBKG() : Exit Sub
 
-                USeBKG_Mclick(N, btn_Filter, b, Nothing)
+                UseBKG_Mclick(N, btn_Filter, b, Nothing)
 
             Case 7      'Enable background filter
                 If EventsAreEnabled = False Then Exit Sub

@@ -583,7 +583,7 @@ Partial Public Class Form_buffer
         End With
     End Sub
 
-    Friend Sub USeBKG_Mclick(ByVal nn As Integer, ByVal fbtn As CustomControlsLib.MyButton, ByVal Sender As Object, Optional ByVal e As System.Windows.Forms.MouseEventArgs = Nothing)
+    Friend Sub UseBKG_Mclick(ByVal nn As Integer, ByVal fbtn As CustomControlsLib.MyButton, ByVal Sender As Object, Optional ByVal e As System.Windows.Forms.MouseEventArgs = Nothing)
         ' fbtn is the filter button. Its checked state decides which cycle the subtraction button
         ' follows.
         Dim btn = CType(Sender, CustomControlsLib.MyButton)
@@ -667,7 +667,7 @@ Partial Public Class Form_buffer
             Redraw(False)
         End With
     End Sub
-    Private Sub btn_ClickButtonArea_1(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles _
+    Private Sub btn_ClickButtonArea(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles _
                 btn_GraphType.ClickButtonArea, _
                 btn_Color.ClickButtonArea, _
                 btn_Buf_Show.ClickButtonArea, _
