@@ -245,7 +245,7 @@ Partial Public Class Form_Calib
         Spectrometer.mCalibA = SpeCur.CalibA
 
         ' Mark in red the track bars if values are changed from factory setup
-        If Math.Abs(tk_A.Value) <> 0 Then
+        If tk_A.Value <> 0 Then
             tk_A.BackColor = HighlightColor
         Else
             tk_A.BackColor = bcol
@@ -326,7 +326,7 @@ Partial Public Class Form_Calib
                 Return True
             End If
             ' Test if text box is focused and then position value at center
-            Dim tc As Control = Module_Utils.FindFocussedControl(CType(Me, Control))
+            Dim tc As Control = Module_Utils.FindFocussedControl(Me)
             Dim s As String = tc.GetType.ToString
             If s.Contains("MyText") Then
                 txt_right_MouseClick(tc)

@@ -71,9 +71,9 @@ Partial Public Class Form_buffer
             ' Busy is set again before the other controls are filled.
             Busy = False
             ' txt_A shows CalibA scaled by 10^7. A CalibA of 2.5E-6 shows as 25.
-            txt_A.NumericValue = CDbl(.CalibA * 10000000)
-            txt_B.NumericValue = CDbl(.CalibB)
-            txt_C.NumericValue = CDbl(.CalibC)
+            txt_A.NumericValue = .CalibA * 10000000
+            txt_B.NumericValue = .CalibB
+            txt_C.NumericValue = .CalibC
             If N <> 0 Then
                 btn_CalibOverride.Checked = .CalibOverride
                 btn_CalibOntop.Checked = .CalibOntop
@@ -82,25 +82,25 @@ Partial Public Class Form_buffer
             ' The handlers for Min, Max, Width, Filter, X and Y test EventsAreEnabled, not Busy.
             ' Filling those boxes here can still write back to SpeN and redraw.
             Busy = True
-            txt_Min.NumericValue = CDbl(.MinEnergy)
-            txt_Max.NumericValue = CDbl(.MaxEnergy)
-            txt_Width.NumericValue = CDbl(.GraphWidth)
+            txt_Min.NumericValue = .MinEnergy
+            txt_Max.NumericValue = .MaxEnergy
+            txt_Width.NumericValue = .GraphWidth
             btn_Filter.Checked = .Filtered
-            txt_Filter.NumericValue = CDbl(.IIRFilter)
+            txt_Filter.NumericValue = .IIRFilter
             btn_BGFilter.Checked = .BGfiltered
             btn_BGShow.Checked = .BGShow
 
             btn_ResComp.Checked = .ResolutionCompensation
-            txt_ResCompSize.NumericValue = CDbl(.ResCompSize)
-            txt_ResCompCenter.NumericValue = CDbl(.ResCompCenter)
-            txt_ResCompLeft.NumericValue = CDbl(.ResCompLeft)
-            txt_ResCompRight.NumericValue = CDbl(.ResCompRight)
+            txt_ResCompSize.NumericValue = .ResCompSize
+            txt_ResCompCenter.NumericValue = .ResCompCenter
+            txt_ResCompLeft.NumericValue = .ResCompLeft
+            txt_ResCompRight.NumericValue = .ResCompRight
             btn_UseBKG.Checked = .BGsub
 
-            txt_AdjY.NumericValue = CDbl(.AdjY)
+            txt_AdjY.NumericValue = .AdjY
             btn_AutoAdjXY.Checked = .AutoAdjXY
-            txt_X.NumericValue = CDbl(.Ofs_X)
-            txt_Y.NumericValue = CDbl(.Ofs_Y)
+            txt_X.NumericValue = .Ofs_X
+            txt_Y.NumericValue = .Ofs_Y
             btn_UseEne.Checked = .UseEne
 
             If N = CurrentSpe Then
@@ -375,9 +375,9 @@ Partial Public Class Form_buffer
     Private Sub tk_A_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tk_A.Scroll
         If Busy Then Return
         Busy = True
-        txt_A.NumericValue = CDbl(tk_A.Value)
+        txt_A.NumericValue = tk_A.Value
         SpeN.CalibA = CSng(txt_A.NumericValue / 10000000.0R)
-        If Math.Abs(tk_A.Value) <> 0 Then tk_A.BackColor = HighlightColor Else tk_A.BackColor = bcol
+        If tk_A.Value <> 0 Then tk_A.BackColor = HighlightColor Else tk_A.BackColor = bcol
         Busy = False
         buf_Redraw()
     End Sub
@@ -410,9 +410,6 @@ Partial Public Class Form_buffer
 
     Private Sub cmb_Refs_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_Refs.SelectedIndexChanged
         If Busy Then Return
-        Dim X = Spectrometer.SelectedX
-        Dim Y = Spectrometer.SelectedY
-
         Pick(cmb_Refs.SelectedIndex)
     End Sub
 

@@ -18,10 +18,7 @@ Public Class Form_chkbox
     End Sub
 
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
-        Dim res As Boolean = Common_keys(keyData, Me)
-        If res = True Then Return True
-        ' Nothing converts to False, so the key counts as not handled.
-        Return Nothing
+        Return Common_keys(keyData, Me)
     End Function
 
 End Class
