@@ -54,9 +54,8 @@ Partial Public Class Form_buffer
                 Form_Main.btn_Graph_Lang(SpeN.GraphType) = N
                 Redraw(False)
 
-            Case 4      'Use as background
+            Case 4      'Filter
                 If EventsAreEnabled = False Then Exit Sub
-                'Procedura normale (scelta di un buffer come fondo)
                 Filter_Mclick(N, btn_UseBKG, b, Nothing)
 
             Case 5    'Reso Comp

@@ -48,7 +48,7 @@ Partial Public Class Form_color
             End If
         End With
         Dim slot = If(n = CurrentSpe, 11, If(n = 1, 0, If(8 <= n And n <= 17, n - 7, -1)))
-        If slot >= 0 And slot <= 11 Then Refs_btnCs(slot).BackColor = c
+        If slot >= 0 Then Refs_btnCs(slot).BackColor = c
         If n = 1 Or (8 <= n And n <= 10) Then Form_Sim.Controls.Find("btn_C" & If(n = 1, 1, n), True)(0).BackColor = c
         If Form_buffer.N = n Then Form_buffer.btn_Color.BackColor = c
         Dim own = Controls.Find("btn_" & If(n = CurrentSpe, 1, Nc), True)
