@@ -24,7 +24,7 @@ Partial Public Class Form_buffer
                 SpeN.Show = btn_Buf_Show.Checked
                 If SpecSim Then
                     Sim_btns(N).Checked = btn_Buf_Show.Checked
-                ElseIf (N <> 0) AndAlso (0 <= nref AndAlso nref <= 10) Then
+                ElseIf (N <> CurrentSpe) AndAlso (0 <= nref AndAlso nref <= 10) Then
                     Refs_btns(nref).Checked = btn_Buf_Show.Checked
                 ElseIf N = CurrentSpe Then
                     Refs_btns(11).Checked = btn_Buf_Show.Checked
@@ -42,7 +42,7 @@ Partial Public Class Form_buffer
                 ' type, N=2..7 gives 202..207 (for example N=5 gives 205), N=8..17 gives 108..117,
                 ' and any other N is used as is.
                 If N = 1 Then Nc = 11
-                If N = 0 Then Nc = 1 + SpeN.GraphType
+                If N = CurrentSpe Then Nc = 1 + SpeN.GraphType
                 If (2 <= N) And (N <= 7) Then Nc += 200
                 If (8 <= N) And (N <= 17) Then Nc += 100
                 Form_color.Pick(Nc)
@@ -62,7 +62,7 @@ Partial Public Class Form_buffer
                 If Busy Then Exit Sub
                 btn_ResComp.Checked = Not (btn_ResComp.Checked)
                 SpeN.ResolutionCompensation = btn_ResComp.Checked
-                If N = 0 Then
+                If N = CurrentSpe Then
                     ' For the current spectrum only the main form checkbox is synced. No redraw is
                     ' done here.
                     Form_Main.chk_ResCompEnable.Checked = btn_ResComp.Checked
@@ -91,7 +91,7 @@ Partial Public Class Form_buffer
 
             Case 9      ' Calib Override
                 btn_CalibOverride.Checked = Not (btn_CalibOverride.Checked)
-                If N = 0 Then
+                If N = CurrentSpe Then
                     Form_Calib.btn_Active.Checked = btn_CalibOverride.Checked
                     Form_Main.btn_Cal.Checked = btn_CalibOverride.Checked
                 Else
@@ -186,8 +186,8 @@ Partial Public Class Form_buffer
                 If Form_Sim.btn_Active.Checked Then Redraw(False)
 
             Case 21         ' Copy from 0
-                If N <> 0 Then
-                    Spectrum(0).CopyFromSpe(N, False)
+                If N <> CurrentSpe Then
+                    Spectrum(CurrentSpe).CopyFromSpe(N, False)
                     RecalcCacheRedraw()
                 End If
 

@@ -74,7 +74,7 @@ Partial Public Class Form_buffer
             txt_A.NumericValue = .CalibA * 10000000
             txt_B.NumericValue = .CalibB
             txt_C.NumericValue = .CalibC
-            If N <> 0 Then
+            If N <> CurrentSpe Then
                 btn_CalibOverride.Checked = .CalibOverride
                 btn_CalibOntop.Checked = .CalibOntop
             End If
@@ -175,7 +175,7 @@ Partial Public Class Form_buffer
         If Not EventsAreEnabled Then Return
 
         ' Spectrum 0 mirrors its filter setting into the main window.
-        If N = 0 Then
+        If N = CurrentSpe Then
             Form_Main.txt_IIR_Filter.NumericValueInteger = txt_Filter.NumericValueInteger
         End If
 
@@ -287,7 +287,7 @@ Partial Public Class Form_buffer
         Busy = False
 
         ' For N=0 the value is passed to the calibration window's box instead of redrawing here.
-        If N = 0 Then
+        If N = CurrentSpe Then
             Form_Calib.txt_C.Text = txt_C.Text
         Else
             buf_Redraw()
@@ -319,7 +319,7 @@ Partial Public Class Form_buffer
         If txt_B.NumericValue <> 1.0R Then tk_B.BackColor = HighlightColor Else tk_B.BackColor = bcol
         Busy = False
 
-        If N = 0 Then
+        If N = CurrentSpe Then
             Form_Calib.txt_B.Text = txt_B.Text
         Else
             buf_Redraw()
@@ -337,7 +337,7 @@ Partial Public Class Form_buffer
         If txt_A.NumericValue <> 0.0R Then tk_A.BackColor = HighlightColor Else tk_A.BackColor = bcol
         Busy = False
 
-        If N = 0 Then
+        If N = CurrentSpe Then
             Form_Calib.txt_A.Text = txt_A.Text
         Else
             buf_Redraw()
@@ -443,7 +443,7 @@ Partial Public Class Form_buffer
         ' For N=0 the value is mirrored to the main window instead of redrawing here. The other
         ' three ResComp boxes do the same.
         SpeN.ResCompSize = txt_ResCompSize.NumericValueInteger
-        If N = 0 Then
+        If N = CurrentSpe Then
             Form_Main.txt_ResCompSize.Text = txt_ResCompSize.Text
         Else
             RecalcCacheRedraw()
@@ -454,7 +454,7 @@ Partial Public Class Form_buffer
     Private Sub txt_ResCompCenter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_ResCompCenter.TextChanged
         If Busy Then Return
         SpeN.ResCompCenter = txt_ResCompCenter.NumericValueInteger
-        If N = 0 Then
+        If N = CurrentSpe Then
             Form_Main.txt_ResCompCenter.Text = txt_ResCompCenter.Text
         Else
             RecalcCacheRedraw()
@@ -463,7 +463,7 @@ Partial Public Class Form_buffer
     Private Sub txt_ResCompLeft_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_ResCompLeft.TextChanged
         If Busy Then Return
         SpeN.ResCompLeft = txt_ResCompLeft.NumericValueInteger
-        If N = 0 Then
+        If N = CurrentSpe Then
             Form_Main.txt_ResCompLeft.Text = txt_ResCompLeft.Text
         Else
             RecalcCacheRedraw()
@@ -472,7 +472,7 @@ Partial Public Class Form_buffer
     Private Sub txt_ResCompRight_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_ResCompRight.TextChanged
         If Busy Then Return
         SpeN.ResCompRight = txt_ResCompRight.NumericValueInteger
-        If N = 0 Then
+        If N = CurrentSpe Then
             Form_Main.txt_ResCompRight.Text = txt_ResCompRight.Text
         Else
             RecalcCacheRedraw()
@@ -482,7 +482,7 @@ Partial Public Class Form_buffer
         If Busy Then Return
         SpeN.Note = txt_UserText.Text
         ' The note of spectrum 0 is kept equal to the main window's user text.
-        If N = 0 Then Form_Main.txt_UserText.Text = txt_UserText.Text
+        If N = CurrentSpe Then Form_Main.txt_UserText.Text = txt_UserText.Text
     End Sub
     ' ========================================================================================
     '   CLICKS
@@ -550,12 +550,12 @@ Partial Public Class Form_buffer
             If nn <= 1 Or (8 <= nn And nn <= 17) Then
                 X = nn - 7
                 If nn = 1 Then X = 0
-                If nn = 0 Then X = 11
+                If nn = CurrentSpe Then X = 11
                 Refs_btnFs(X).Checked = btn.Checked
                 Refs_btnFs(X).BorderColor = btn.BorderColor
             End If
 
-            If nn = 0 Then
+            If nn = CurrentSpe Then
                 Form_Main.btn_IIR_Filter.Checked = btn.Checked
                 Form_Main.btn_IIR_Filter.BorderColor = btn.BorderColor
             End If
@@ -636,13 +636,13 @@ Partial Public Class Form_buffer
             If nn = 1 Or (8 <= nn And nn <= 17) Then
                 X = nn - 7
                 If nn = 1 Then X = 0
-                If nn = 0 Then X = 11
+                If nn = CurrentSpe Then X = 11
                 Refs_btnFs(X).Checked = fbtn.Checked
                 Refs_btnFs(X).BorderColor = fbtn.BorderColor
             End If
 
             ' Spectrum 0 also mirrors both buttons into the main window.
-            If nn = 0 Then
+            If nn = CurrentSpe Then
                 Form_Main.btn_IIR_Filter.Checked = fbtn.Checked
                 Form_Main.btn_IIR_Filter.BorderColor = fbtn.BorderColor
                 Form_Main.btn_UseBkg.Checked = btn.Checked
