@@ -271,15 +271,15 @@ Partial Public Class Form_buffer
         ' btn tracks the focused button for the Space shortcut. It is cleared on Leave.
         btn = sender
     End Sub
-    Private Sub bufbtn_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_GraphType.Leave, btn_Filter.Leave, btn_Buf_Show.Leave, btn_BackToCurrent.Leave, btn_BGShow.Leave, btn_AutoAdjXY.Leave, btn_BGFilter.Leave, btn_CalibOverride.Leave, btn_CalibOntop.Leave, btn_Color.Leave, btn_ResComp.Leave, btn_UseEne.Leave, btn_UseBKG.Leave, btn_Settle.Leave, btn_Copy_Current.Leave, btn_Copy_Selected.Leave, btn_SaveAs.Leave, btn_Save.Leave, btn_load.Leave, btn_Browse.Leave, btn_GenSpecSim.Leave
+    Private Sub buf_btn_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_GraphType.Leave, btn_Filter.Leave, btn_Buf_Show.Leave, btn_BackToCurrent.Leave, btn_BGShow.Leave, btn_AutoAdjXY.Leave, btn_BGFilter.Leave, btn_CalibOverride.Leave, btn_CalibOntop.Leave, btn_Color.Leave, btn_ResComp.Leave, btn_UseEne.Leave, btn_UseBKG.Leave, btn_Settle.Leave, btn_Copy_Current.Leave, btn_Copy_Selected.Leave, btn_SaveAs.Leave, btn_Save.Leave, btn_load.Leave, btn_Browse.Leave, btn_GenSpecSim.Leave
         btn_Leave(sender)
         btn = Nothing
     End Sub
 
-    Private Sub txt_Width_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_Max.Enter, txt_Min.Enter, txt_A.Enter, txt_B.Enter, txt_C.Enter, txt_X.Enter, txt_Y.Enter, txt_AdjY.Enter, txt_Width.Enter, txt_ResCompLeft.Enter, txt_ResCompSize.Enter, txt_ResCompCenter.Enter, txt_ResCompRight.Enter, txt_Filter.Enter
+    Private Sub buf_txt_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_Max.Enter, txt_Min.Enter, txt_A.Enter, txt_B.Enter, txt_C.Enter, txt_X.Enter, txt_Y.Enter, txt_AdjY.Enter, txt_Width.Enter, txt_ResCompLeft.Enter, txt_ResCompSize.Enter, txt_ResCompCenter.Enter, txt_ResCompRight.Enter, txt_Filter.Enter
         txt_num_enter(sender)
     End Sub
-    Private Sub txt_Width_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_Max.Leave, txt_Min.Leave, txt_A.Leave, txt_B.Leave, txt_C.Leave, txt_X.Leave, txt_Y.Leave, txt_AdjY.Leave, txt_Width.Leave, txt_ResCompLeft.Leave, txt_ResCompSize.Leave, txt_ResCompCenter.Leave, txt_ResCompRight.Leave, txt_Filter.Leave
+    Private Sub buf_txt_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_Max.Leave, txt_Min.Leave, txt_A.Leave, txt_B.Leave, txt_C.Leave, txt_X.Leave, txt_Y.Leave, txt_AdjY.Leave, txt_Width.Leave, txt_ResCompLeft.Leave, txt_ResCompSize.Leave, txt_ResCompCenter.Leave, txt_ResCompRight.Leave, txt_Filter.Leave
         txt_num_leave(sender)
     End Sub
 
